@@ -1,0 +1,58 @@
+Imports eBdb.EpubReader
+
+Public Class Form1
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        WebBrowser2.Navigate("http://www.ebook-home.example")
+    End Sub
+
+    ''' <summary>
+    ''' Shows the chosen book as one HTML page.
+    ''' </summary>
+    Private Sub AçToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AçToolStripMenuItem.Click
+
+        ofd.Filter = "Epub File |*.epub|Tümü (*.*)|*.*"
+        If ofd.ShowDialog = Windows.Forms.DialogResult.OK Then
+            ' Hiding the top image and bottom strip lets the fill-docked WebBrowser1 use the
+            ' whole client area.
+            PictureBox1.Visible = False
+            WebBrowser2.Visible = False
+
+            Dim book As New Epub(ofd.FileName)
+
+            Dim html As String = book.GetContentAsHtml()
+            ' String.Replace is case-sensitive and replaces every match, so these lines also
+            ' change matching text inside the book itself.
+            html = html.Replace("Table of Contents", "")
+            html = html.Replace("Start", "Epub Ebook-Reader")
+            ' Each pattern removes nothing unless it matches the markup exactly, including
+            ' attribute order and spacing.
+            html = html.Replace("<svg xmlns=""http://www.w3.org/2000/svg"" xmlns:xlink=""http://www.w3.org/1999/xlink"" version=""1.1"" width=""100%"" height=""100%"" viewBox=""0 0 181 279"" preserveAspectRatio=""none"">", "<p>&nbsp;</p>")
+            html = html.Replace("<image width=""181"" height=""279"" xlink:href=""#cover_jpeg""/>", "")
+            html = html.Replace("<h2></h2><ul><li><a href=""#titlepage_xhtml"">Start</a></li></ul><a id=""titlepage_xhtml""/>", "")
+            WebBrowser1.DocumentText = html
+
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' End stops the process at once, so FormClosing and FormClosed handlers do not run.
+    ''' </summary>
+    Private Sub KapatToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KapatToolStripMenuItem.Click
+        End
+    End Sub
+
+    Private Sub AnaSayfaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AnaSayfaToolStripMenuItem.Click
+        Process.Start("http://www.ebook-home.example")
+    End Sub
+
+    Private Sub TelifHakkıToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TelifHakkıToolStripMenuItem.Click
+        MsgBox("Deniz Kaya", MsgBoxStyle.Information, Nothing)
+    End Sub
+
+    Private Sub HakkındaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HakkındaToolStripMenuItem.Click
+    End Sub
+
+    Private Sub MenuStrip1_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles MenuStrip1.ItemClicked
+    End Sub
+End Class
