@@ -24,12 +24,12 @@ Public Class Form1
             ' String.Replace is case-sensitive and replaces every match, so these lines also
             ' change matching text inside the book itself.
             html = html.Replace("Table of Contents", "")
+            html = html.Replace("<h2></h2><ul><li><a href=""#titlepage_xhtml"">Start</a></li></ul><a id=""titlepage_xhtml""/>", "")
             html = html.Replace("Start", "Epub Ebook-Reader")
             ' Each pattern removes nothing unless it matches the markup exactly, including
             ' attribute order and spacing.
             html = html.Replace("<svg xmlns=""http://www.w3.org/2000/svg"" xmlns:xlink=""http://www.w3.org/1999/xlink"" version=""1.1"" width=""100%"" height=""100%"" viewBox=""0 0 181 279"" preserveAspectRatio=""none"">", "<p>&nbsp;</p>")
             html = html.Replace("<image width=""181"" height=""279"" xlink:href=""#cover_jpeg""/>", "")
-            html = html.Replace("<h2></h2><ul><li><a href=""#titlepage_xhtml"">Start</a></li></ul><a id=""titlepage_xhtml""/>", "")
             WebBrowser1.DocumentText = html
 
         End If
