@@ -21,11 +21,11 @@ Public Class Form1
             Dim book As New Epub(ofd.FileName)
 
             Dim html As String = book.GetContentAsHtml()
-            ' String.Replace is case-sensitive and replaces every match, so these lines also
-            ' change matching text inside the book itself.
-            html = html.Replace("Table of Contents", "")
+            ' The heading is emptied and a "Start" entry renamed only in the contents list, before
+            ' the first document's anchor, so the book's own text stays as it is.
+            html = Regex.Replace(html, "<h2>Table of Contents</h2>(?<!<a id=.*)", "<h2></h2>", RegexOptions.Singleline)
             html = html.Replace("<h2></h2><ul><li><a href=""#titlepage_xhtml"">Start</a></li></ul><a id=""titlepage_xhtml""/>", "")
-            html = html.Replace("Start", "Epub Ebook-Reader")
+            html = Regex.Replace(html, ">Start</a>(?<!<a id=.*)", ">Epub Ebook-Reader</a>", RegexOptions.Singleline)
             ' Each pattern removes nothing unless it matches the markup exactly, including
             ' attribute order and spacing.
             html = html.Replace("<svg xmlns=""http://www.w3.org/2000/svg"" xmlns:xlink=""http://www.w3.org/1999/xlink"" version=""1.1"" width=""100%"" height=""100%"" viewBox=""0 0 181 279"" preserveAspectRatio=""none"">", "<p>&nbsp;</p>")
