@@ -13,14 +13,20 @@ Public Class Form1
 
         ofd.Filter = "Epub File |*.epub|Tümü (*.*)|*.*"
         If ofd.ShowDialog = Windows.Forms.DialogResult.OK Then
+            Dim html As String
+            Try
+                Dim book As New Epub(ofd.FileName)
+                html = book.GetContentAsHtml()
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical, Nothing)
+                Return
+            End Try
+
             ' Hiding the top image and bottom strip lets the fill-docked WebBrowser1 use the
             ' whole client area.
             PictureBox1.Visible = False
             WebBrowser2.Visible = False
 
-            Dim book As New Epub(ofd.FileName)
-
-            Dim html As String = book.GetContentAsHtml()
             ' The heading is emptied and a "Start" entry renamed only in the contents list, before
             ' the first document's anchor, so the book's own text stays as it is.
             html = Regex.Replace(html, "<h2>Table of Contents</h2>(?<!<a id=.*)", "<h2></h2>", RegexOptions.Singleline)

@@ -3,7 +3,7 @@ Imports WindowsApplication1
 Public Class Form1Tests
 
     ''' <summary>Calls answer with the first dialog that opens over the main form, from a timer started before the click.</summary>
-    Private Shared Sub AnswerDialog(answer As Action(Of Form))
+    Private Shared Function AnswerDialog(answer As Action(Of Form)) As Timer
         Dim timer As New Timer With {.Interval = 200}
         AddHandler timer.Tick,
             Sub()
@@ -14,7 +14,8 @@ Public Class Form1Tests
                 End If
             End Sub
         timer.Start()
-    End Sub
+        Return timer
+    End Function
 
     Private Shared Function MenuItem(form As Form1, menu As String, item As String) As ToolStripMenuItem
         Dim top = form.MainMenuStrip.Items.Cast(Of ToolStripMenuItem)().Single(Function(i) i.Text = menu)
@@ -50,23 +51,33 @@ Public Class Form1Tests
     End Sub
 
     <Theory>
-    <InlineData(True)>
-    <InlineData(False)>
-    Public Sub OpenHidesBannerAndStripOnlyWhenABookIsChosen(choose As Boolean)
+    <InlineData("book.epub", False)>
+    <InlineData(Nothing, True)>
+    <InlineData("WindowsApplication1.exe", True)>
+    Public Sub OpenHidesBannerAndStripOnlyWhenABookIsRead(file As String, bannerShown As Boolean)
         Using form As New Form1()
             form.Show()
+            Dim message As Form = Nothing
+            Dim messageTimer As Timer = Nothing
             AnswerDialog(
                 Sub(dialog)
-                    If Not choose Then
+                    If file Is Nothing Then
                         CType(dialog.CancelButton, Button).PerformClick()
                         Return
                     End If
-                    dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = IO.Path.GetFullPath("book.epub")
+                    dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = IO.Path.GetFullPath(file)
                     CType(dialog.AcceptButton, Button).PerformClick()
+                    messageTimer = AnswerDialog(
+                        Sub(box)
+                            message = box
+                            CType(box.AcceptButton, Button).PerformClick()
+                        End Sub)
                 End Sub)
             MenuItem(form, "File", "Open").PerformClick()
-            Assert.Equal(Not choose, form.Controls("PictureBox1").Visible)
-            Assert.Equal(Not choose, form.Controls("WebBrowser2").Visible)
+            messageTimer?.Stop()
+            Assert.Equal(bannerShown, form.Controls("PictureBox1").Visible)
+            Assert.Equal(bannerShown, form.Controls("WebBrowser2").Visible)
+            Assert.Equal(file IsNot Nothing AndAlso bannerShown, message IsNot Nothing)
         End Using
     End Sub
 End Class
