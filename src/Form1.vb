@@ -18,7 +18,7 @@ Public Class Form1
                 Dim book As New Epub(ofd.FileName)
                 html = book.GetContentAsHtml()
             Catch ex As Exception
-                MsgBox(ex.Message, MsgBoxStyle.Critical, Nothing)
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
                 Return
             End Try
 
@@ -53,7 +53,7 @@ Public Class Form1
     End Sub
 
     Private Sub TelifHakkıToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TelifHakkıToolStripMenuItem.Click
-        MsgBox("Deniz Kaya", MsgBoxStyle.Information, Nothing)
+        MsgBox("Deniz Kaya", MsgBoxStyle.Information)
     End Sub
 
     Private Sub HakkındaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HakkındaToolStripMenuItem.Click
